@@ -212,11 +212,12 @@ Partial Class DataBaseForm
         '
         Me.UserPwDataDataGridView.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or (System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right)), System.Windows.Forms.AnchorStyles)
+        Me.UserPwDataDataGridView.AllowUserToAddRows = False
         Me.UserPwDataDataGridView.AutoGenerateColumns = False
-        Me.UserPwDataDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.UserPwDataDataGridView.BackgroundColor = System.Drawing.SystemColors.ActiveCaptionText
         Me.UserPwDataDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.UserPwDataDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
+        Me.UserPwDataDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.UserPwDataDataGridView.DataSource = Me.UserPwDataBindingSource
         Me.UserPwDataDataGridView.Location = New System.Drawing.Point(0, 96)
         Me.UserPwDataDataGridView.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)

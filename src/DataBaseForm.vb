@@ -41,6 +41,14 @@ Public Class DataBaseForm
         Me.AccountTextBox.Select()
     End Sub
 
+    Private Sub UserPwDataBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles UserPwDataBindingSource.ListChanged
+        ' Under Mono the binding source stays where it was when AddNew adds a row, so the fields
+        ' would edit the old entry: move to the new row, as .NET does.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.UserPwDataBindingSource(e.NewIndex), DataRowView).IsNew Then
+            Me.UserPwDataBindingSource.Position = e.NewIndex
+        End If
+    End Sub
+
     Private Sub DeleteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripMenuItem.Click
         ' Reuses the navigator's delete, so the row is removed only from the DataTable until Save
         ' is pressed.
@@ -69,8 +77,9 @@ Public Class DataBaseForm
    
     Private Sub Form_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' Exiting the whole application here is needed because Form1 is only hidden. Otherwise the
-        ' process would stay alive after this window closes.
-        Application.Exit()
+        ' process would stay alive after this window closes. When Application.Exit is what closes it,
+        ' calling it again would start the exit over and over under Mono.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
 
     End Sub
    
