@@ -1,16 +1,18 @@
 Public Class DataBaseForm
     Private Sub UserPwDataBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserPwDataBindingNavigatorSaveItem.Click
 
-        ' Validate pushes the focused text box's pending value into its binding. EndEdit then
-        ' commits the current row to the DataTable. Without both, UpdateAll would miss the row
-        ' still being typed.
-        Me.Validate()
+        ' ValidateChildren pushes the focused text box's pending value into its binding (Mono's
+        ' Validate does nothing). EndEdit then commits the current row to the DataTable. Without
+        ' both, UpdateAll would miss the row still being typed.
+        Me.ValidateChildren()
         Me.UserPwDataBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Database1DataSet)
     End Sub
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Form1.Hide()
         Me.UserPwDataTableAdapter.Fill(Me.Database1DataSet.UserPwData)
+        ' Mono sizes a ToolStripTextBox to its text, so the empty Account box would have no width.
+        Me.AccountToolStripTextBox.Control.MinimumSize = New Size(100, 0)
 
     End Sub
     Private Sub PasswordTextBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles PasswordTextBox.KeyDown
@@ -43,9 +45,14 @@ Public Class DataBaseForm
 
     Private Sub UserPwDataBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles UserPwDataBindingSource.ListChanged
         ' Under Mono the binding source stays where it was when AddNew adds a row, so the fields
-        ' would edit the old entry: move to the new row, as .NET does.
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.UserPwDataBindingSource(e.NewIndex), DataRowView).IsNew Then
-            Me.UserPwDataBindingSource.Position = e.NewIndex
+        ' would edit the old entry: move to the new row, as .NET does. When that row is kept, the
+        ' second ItemAdded gives Mono's grid a stray row: redraw the grid once the keeping is done.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            If CType(Me.UserPwDataBindingSource(e.NewIndex), DataRowView).IsNew Then
+                Me.UserPwDataBindingSource.Position = e.NewIndex
+            Else
+                Me.BeginInvoke(New MethodInvoker(Sub() Me.UserPwDataBindingSource.ResetBindings(False)))
+            End If
         End If
     End Sub
 
@@ -124,6 +131,14 @@ Public Class DataBaseForm
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = True
             Me.Account1ToolStripButton.PerformClick()
+        End If
+    End Sub
+
+    Private Sub BindingNavigatorPositionItem_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BindingNavigatorPositionItem.KeyDown
+        ' Mono's BindingNavigator does not move to a typed position on Enter, as .NET's does.
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            Me.UserPwDataBindingSource.Position = CInt(Val(Me.BindingNavigatorPositionItem.Text)) - 1
         End If
     End Sub
 
