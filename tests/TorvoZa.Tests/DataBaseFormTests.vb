@@ -1,5 +1,3 @@
-Imports TorvoZa
-
 Public Class DataBaseFormTests
     Inherits FormsTest
 

@@ -1,6 +1,3 @@
-Imports TorvoZa
-Imports TorvoZa.Database1DataSetTableAdapters
-
 ' The tests drive the program's forms one at a time, as a user does.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
