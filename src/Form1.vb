@@ -1,6 +1,6 @@
 Public Class Form1
     Private Sub login_button_Click(sender As Object, e As EventArgs) Handles login_button.Click
-        If pwTextbox.Text = My.Settings.password Then
+        If PasswordMatches(pwTextbox.Text, My.Settings.password) Then
             ' DataBaseForm hides this window when it loads.
             DataBaseForm.Show()
         Else

@@ -10,7 +10,7 @@ Public Class changepwForm
     End Sub
     Private Sub cpw_submit_button_Click(sender As Object, e As EventArgs) Handles cpw_submit_button.Click
         oldpw = My.Settings.password
-        If oldpwTextbox.Text = oldpw Then
+        If PasswordMatches(oldpwTextbox.Text, oldpw) Then
             tempPw = newpw_textbox.Text
             Dim ConfirmChange As DialogResult = MessageBox.Show("Change your password to: " & tempPw & "?", "Confirm?", MessageBoxButtons.YesNoCancel)
             If ConfirmChange = Windows.Forms.DialogResult.Cancel Then
@@ -18,11 +18,11 @@ Public Class changepwForm
                 MessageBox.Show("Password Not Changed")
             ElseIf ConfirmChange = Windows.Forms.DialogResult.Yes Then
                 tempPw = newpw_textbox.Text
-                My.Settings.password = tempPw
-                MessageBox.Show("Password changed to: " & My.Settings.password & "")
+                My.Settings.password = HashPassword(tempPw)
+                MessageBox.Show("Password changed to: " & tempPw & "")
                 Me.Hide()
             End If
-        ElseIf oldpwTextbox.Text <> oldpw Then
+        ElseIf Not PasswordMatches(oldpwTextbox.Text, oldpw) Then
             MessageBox.Show("Old Password Incorrect!")
         End If
     End Sub

@@ -23,6 +23,7 @@ Public Class ChangePasswordTests
         Dim window = ChangePassword("password", "secret")
         Assert.Equal({"Change your password to: secret?", "Password changed to: secret"}, Answer(Sub() Press(window.newpw_textbox, Keys.Enter), "Yes", "OK"))
         Assert.False(window.Visible)
+        Assert.DoesNotContain("secret", TorvoZa.My.MySettings.Default.password)
         Application.OpenForms.OfType(Of DataBaseForm).Single().Dispose()
         Dim login = TorvoZa.My.MyProject.Forms.Form1
         login.Show()
