@@ -22,7 +22,7 @@ Public Class changepwForm
                 MessageBox.Show("Password changed to: " & tempPw & "")
                 Me.Hide()
             End If
-        ElseIf Not PasswordMatches(oldpwTextbox.Text, oldpw) Then
+        Else
             MessageBox.Show("Old Password Incorrect!")
         End If
     End Sub
