@@ -8,7 +8,7 @@ Public Class DataBaseForm
         Me.UserPwDataBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Database1DataSet)
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DataBaseForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Form1.Hide()
         Me.UserPwDataTableAdapter.Fill(Me.Database1DataSet.UserPwData)
         ' Mono sizes a ToolStripTextBox to its text, so the empty Account box would have no width.
